@@ -14,6 +14,12 @@ Partial Public Class default_aspx
     Private Shared __stringResource As Object
     Private Shared __fileDependencies As Object
 
+    ' This assembly carries no native string resource (Mono's own ReadStringResource throws), so the
+    ' page's stored text is absent: Nothing makes WriteUTF8ResourceString write nothing for its slices.
+    Protected Shadows Function ReadStringResource() As Object
+        Return Nothing
+    End Function
+
     <DebuggerNonUserCode>
     Private Function __BuildControlform1() As HtmlForm
         Dim formControl As New HtmlForm()
