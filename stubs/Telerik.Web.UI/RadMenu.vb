@@ -1,8 +1,6 @@
 ' Stand-in for the Telerik UI controls: the menu and its items. Items are child controls (an item is
 ' a naming container, its template instantiated into it as soon as it is set), so what the page
 ' changes on them and on their template's controls survives a postback in view state.
-Imports System.Collections.ObjectModel
-
 Namespace Telerik.Web.UI
 
     Public Class RadMenu
@@ -45,17 +43,10 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadMenuItemCollection
-        Inherits Collection(Of RadMenuItem)
-
-        Private ReadOnly Owner As Control
+        Inherits ChildControlCollection(Of RadMenuItem)
 
         Public Sub New(owner As Control)
-            Me.Owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RadMenuItem)
-            MyBase.InsertItem(index, item)
-            Owner.Controls.Add(item)
+            MyBase.New(owner)
         End Sub
 
         Friend Shared Function FindByValue(items As RadMenuItemCollection, value As String) As RadMenuItem

@@ -1,7 +1,5 @@
 ' Stand-in for the Telerik UI controls: the tab strip and its tabs. The tabs are child controls, so
 ' their visibility and selection survive a postback in view state.
-Imports System.Collections.ObjectModel
-
 Namespace Telerik.Web.UI
 
     Public Class RadTabStrip
@@ -40,17 +38,10 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadTabCollection
-        Inherits Collection(Of RadTab)
-
-        Private ReadOnly Owner As RadTabStrip
+        Inherits ChildControlCollection(Of RadTab)
 
         Public Sub New(owner As RadTabStrip)
-            Me.Owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RadTab)
-            MyBase.InsertItem(index, item)
-            Owner.Controls.AddAt(index, item)
+            MyBase.New(owner)
         End Sub
     End Class
 
