@@ -9,8 +9,8 @@ RUN_DIR=$(mktemp -d)
 "$repo/start.sh" > "$RUN_DIR.log" 2>&1 &
 server=$!
 trap 'kill -TERM $server; wait $server' EXIT
-for i in $(seq 60); do
-    curl -s -o /dev/null http://127.0.0.1:8085/signin.aspx && break
+for i in $(seq 120); do
+    curl -sf -o /dev/null http://127.0.0.1:8085/default.aspx && break
     sleep 1
 done
-mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$repo/tests/bin/Tests.dll" -parallel none
+mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$repo/tests/bin/Tests.dll" -parallel none
