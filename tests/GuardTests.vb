@@ -23,11 +23,15 @@ Public Class GuardTests
         End Try
     End Sub
 
-    ' The site restarts when its web.config changes: where it redirects once it has (or after 20 s).
+    ' The site restarts when its web.config changes, and fastcgi-mono-server4 drops a request that comes
+    ' in meanwhile (nginx answers it 504 after a minute): where it redirects once it has restarted.
     Private Shared Function RedirectOnceRestarted(expected As String) As String
         Dim location As String = ""
         For i As Integer = 1 To 40
-            location = New Browser().RedirectedTo()
+            Try
+                location = New Browser(5).RedirectedTo()
+            Catch dropped As AggregateException
+            End Try
             If location = expected Then Exit For
             Threading.Thread.Sleep(500)
         Next

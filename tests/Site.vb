@@ -61,8 +61,9 @@ Public Class Browser
     Public ReadOnly Cookies As New CookieContainer
     Private ReadOnly Client As HttpClient
 
-    Public Sub New()
-        Client = New HttpClient(New HttpClientHandler With {.CookieContainer = Cookies, .AllowAutoRedirect = False})
+    Public Sub New(Optional timeoutSeconds As Integer = 100)
+        Client = New HttpClient(New HttpClientHandler With {.CookieContainer = Cookies, .AllowAutoRedirect = False}) With {
+            .Timeout = TimeSpan.FromSeconds(timeoutSeconds)}
     End Sub
 
     Public Shared Function SignedIn(Optional userID As String = "tester") As Browser
