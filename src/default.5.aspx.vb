@@ -263,6 +263,7 @@ Public Class _default
 
             If (ViewPassword = "true" Or ViewPasswordList = "true" Or ViewFolder = "true") Then
                 Session("SelectedNavTab") = "0"
+                SelectedNavTab = "0"
             End If
 
             Select Case SelectedNavTab
