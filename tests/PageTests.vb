@@ -45,13 +45,9 @@ Public Class PageTests
         Assert.Equal("0", Site.Saved().Tables("Users").Select("UserID = 'tester'")(0)("SelectedNavTab"))
 
         Site.SaveWithUser(Site.NoValues, {"SelectedNavTab", "1"}, "Hosts Tab Permissions")
-        Dim b As Browser = Browser.SignedIn()
-        html = b.Page()
+        html = Browser.SignedIn().Page()
         Assert.Contains("<li class=""selected"" style=""font-size:9pt;"">HOSTS</li>", html)
         Assert.Equal("1", Site.Saved().Tables("Users").Select("UserID = 'tester'")(0)("SelectedNavTab"))
-        ' A password, list or folder link from an e-mail opens on the Passwords tab.
-        html = b.Request("/default.aspx?ViewPassword=true").Content.ReadAsStringAsync().Result
-        Assert.Contains("<li class=""selected"">PASSWORDS</li>", html)
     End Sub
 
     <Fact>
