@@ -24,13 +24,14 @@ Public Class GuardTests
     End Sub
 
     ' The site restarts when its web.config changes, and fastcgi-mono-server4 drops a request that comes
-    ' in meanwhile (nginx answers it 504 after a minute): where it redirects once it has restarted.
+    ' in meanwhile (nginx answers it 504 after a minute) or answers it 400: where it redirects once it
+    ' has restarted.
     Private Shared Function RedirectOnceRestarted(expected As String) As String
         Dim location As String = ""
         For i As Integer = 1 To 40
             Try
                 location = New Browser(5).RedirectedTo()
-            Catch dropped As AggregateException
+            Catch droppedOrRefused As Exception
             End Try
             If location = expected Then Exit For
             Threading.Thread.Sleep(500)
