@@ -9,23 +9,19 @@ Partial Public Class default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control72() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 86262
         traceData(3) = 50
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlUserNameTD() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         UserNameTD = ctrl
         ctrl.ID = "UserNameTD"
@@ -39,73 +35,61 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(buttonDiv)
         trailingLiteral = __BuildControl__control72()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 85583
         traceData(3) = 734
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control73() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                                                <td style=""vertical-align: middle; height: 100%; width: 50px !important; padding: 0px; margin: 0px; border: 0px;"">" & vbCrLf & "                                                    ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 86317
         traceData(3) = 220
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLogoutButtonDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         LogoutButtonDiv = ctrl
         ctrl.ID = "LogoutButtonDiv"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 50px; height: 100%; border-left: 1px solid #9ebfd8; background: url(/images/white-logoff-16.png) no-repeat center;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("onclick", "return Logout_Clicked();")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 86537
         traceData(3) = 212
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control74() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                </td>" & vbCrLf & "                                            </tr>" & vbCrLf & "                                        </table> " & vbCrLf & "                                    ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 86749
         traceData(3) = 195
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlGlobalToolbarID() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         GlobalToolbarID = ctrl
         ctrl.ID = "GlobalToolbarID"
@@ -143,16 +127,14 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(logoutDiv)
         trailingLiteral = __BuildControl__control74()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 81728
         traceData(3) = 5221
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
@@ -167,19 +149,16 @@ Partial Public Class default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control39() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim ctrl As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control40(ctrl.Cells)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 79872
         traceData(3) = 7148
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
@@ -190,112 +169,93 @@ Partial Public Class default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlheaderTable() As HtmlTable
-        Dim result As HtmlTable
         Dim ctrl As HtmlTable = New HtmlTable()
         headerTable = ctrl
         ctrl.ID = "headerTable"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; border-style: none; border-spacing: 0px !important;")
         __BuildControl__control38(ctrl.Rows)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 79726
         traceData(3) = 7360
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control75() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            </div>" & vbCrLf & vbCrLf & "                            ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87086
         traceData(3) = 68
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control76() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87328
         traceData(3) = 34
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control77() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                    ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87578
         traceData(3) = 38
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlShowHideMenuImage() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim ctrl As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         ShowHideMenuImage = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ShowHideMenuImage"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("src", "/images/white-menushowhide-16.png")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 13px; height: 13px; border: none;")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87616
         traceData(3) = 140
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control78() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87756
         traceData(3) = 34
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlShowHideMenuLink() As HtmlAnchor
-        Dim result As HtmlAnchor
         Dim ctrl As HtmlAnchor = New HtmlAnchor()
         ShowHideMenuLink = ctrl
         ctrl.ID = "ShowHideMenuLink"
@@ -312,90 +272,75 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(menuImage)
         trailingLiteral = __BuildControl__control78()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87362
         traceData(3) = 432
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control79() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("   " & vbCrLf & vbCrLf & "                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87794
         traceData(3) = 39
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control80() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88005
         traceData(3) = 34
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlPinnedImage() As HtmlImage
-        Dim result As HtmlImage
         Dim ctrl As HtmlImage = New HtmlImage()
         PinnedImage = ctrl
         ctrl.ID = "PinnedImage"
         ctrl.Src = "/images/white-unpinned-16.png"
         ctrl.Alt = ""
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "float: right; border-style: none; width: 14px; height: 14px;")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88039
         traceData(3) = 151
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control81() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88190
         traceData(3) = 34
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlPinMenuLink() As HtmlAnchor
-        Dim result As HtmlAnchor
         Dim ctrl As HtmlAnchor = New HtmlAnchor()
         PinMenuLink = ctrl
         ctrl.ID = "PinMenuLink"
@@ -412,37 +357,31 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(pinImage)
         trailingLiteral = __BuildControl__control81()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87833
         traceData(3) = 395
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control82() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88228
         traceData(3) = 30
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlExpandCollapseDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         ExpandCollapseDiv = ctrl
         ctrl.ID = "ExpandCollapseDiv"
@@ -462,128 +401,102 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(pinLink)
         trailingLiteral = __BuildControl__control82()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 87154
         traceData(3) = 1110
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control83() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                            ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88264
         traceData(3) = 32
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control84() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                <table style=""width: 100%; border: none; border-spacing: 0px !important;"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88482
         traceData(3) = 242
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control85() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                               ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88827
         traceData(3) = 49
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control87() As RadTab
-        Dim result As RadTab
         Dim tab As RadTab = New RadTab()
         tab.ApplyStyleSheetSkin(Me)
         tab.Text = "PASSWORDS"
         tab.Selected = True
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = tab
         traceData(1) = Nothing
         traceData(2) = 89182
         traceData(3) = 66
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = tab
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return tab
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control88() As RadTab
-        Dim result As RadTab
         Dim tab As RadTab = New RadTab()
         tab.ApplyStyleSheetSkin(Me)
         tab.Text = "HOSTS"
-        Dim font As FontInfo = tab.Font
-        Dim sizeUnit As Unit = New Unit(9.0R, UnitType.Point)
-        Dim fontSize As FontUnit = New FontUnit(sizeUnit)
-        font.Size = fontSize
-        Dim self As default_aspx = Me
+        tab.Font.Size = New FontUnit(New Unit(9.0R, UnitType.Point))
         Dim traceData(4) As Object
         traceData(0) = tab
         traceData(1) = Nothing
         traceData(2) = 89302
         traceData(3) = 60
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = tab
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return tab
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control89() As RadTab
-        Dim result As RadTab
         Dim tab As RadTab = New RadTab()
         tab.ApplyStyleSheetSkin(Me)
         tab.Text = "ADMINISTRATION"
-        Dim font As FontInfo = tab.Font
-        Dim sizeUnit As Unit = New Unit(9.0R, UnitType.Point)
-        Dim fontSize As FontUnit = New FontUnit(sizeUnit)
-        font.Size = fontSize
+        tab.Font.Size = New FontUnit(New Unit(9.0R, UnitType.Point))
         tab.Visible = False
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = tab
         traceData(1) = Nothing
         traceData(2) = 89416
         traceData(3) = 85
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = tab
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return tab
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
@@ -598,51 +511,42 @@ Partial Public Class default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlRadTabStrip1() As RadTabStrip
-        Dim result As RadTabStrip
         Dim ctrl As RadTabStrip = New RadTabStrip()
         RadTabStrip1 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "RadTabStrip1"
         ctrl.Orientation = TabStripOrientation.HorizontalTop
-        Dim tabStrip As RadTabStrip = ctrl
-        Dim stripWidth As Unit = New Unit(400.0R, UnitType.Pixel)
-        tabStrip.Width = stripWidth
+        ctrl.Width = New Unit(400.0R, UnitType.Pixel)
         ctrl.SelectedIndex = 0
         ctrl.Skin = "Bootstrap"
         ctrl.CausesValidation = False
         ctrl.OnClientTabSelected = "OnClientTabSelected"
         __BuildControl__control86(ctrl.Tabs)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88876
         traceData(3) = 754
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control90() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("                                               " & vbCrLf & "                                            ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 89630
         traceData(3) = 93
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlNavTitle() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         NavTitle = ctrl
         ctrl.ID = "NavTitle"
@@ -657,37 +561,31 @@ Partial Public Class default_aspx
         parser.AddParsedSubObject(tabStrip)
         trailingLiteral = __BuildControl__control90()
         parser.AddParsedSubObject(trailingLiteral)
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 88724
         traceData(3) = 1005
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control91() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""text-align: right;"">" & vbCrLf & "                                           " & vbCrLf & "                                            <div class=""panelTitle"" style=""margin-right: 7px; font-size: 13px; text-align: right;"">" & vbCrLf & "                                               ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 89729
         traceData(3) = 347
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlClearClipboardButton() As LinkButton
-        Dim result As LinkButton
         Dim ctrl As LinkButton = New LinkButton()
         ClearClipboardButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -698,67 +596,56 @@ Partial Public Class default_aspx
         ctrl.Text = "Clear Clipboard"
         ctrl.OnClientClick = "return clearNonIEClipboard();"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none; float: right; margin-left: 10px; margin-right: 5px; margin-top: -5px; vertical-align: middle !important;")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 90076
         traceData(3) = 334
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control92() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                                              ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 90410
         traceData(3) = 50
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control93() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                    ")
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 90566
         traceData(3) = 54
         traceData(4) = True
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control94() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim ctrl As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ImageUrl = "~/images/red-info-16.png"
         ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.TextTop
-        Dim self As default_aspx = Me
         Dim traceData(4) As Object
         traceData(0) = ctrl
         traceData(1) = Nothing
         traceData(2) = 90620
         traceData(3) = 85
         traceData(4) = False
-        self.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(traceData)
+        Return ctrl
     End Function
 
 End Class
