@@ -114,17 +114,16 @@ Partial Public Class default_aspx
     Private Function __BuildControlSearchbox() As Global.Telerik.Web.UI.RadSearchBox
         Dim ctrl As Global.Telerik.Web.UI.RadSearchBox = New Global.Telerik.Web.UI.RadSearchBox()
         Me.Searchbox = ctrl
-        CType(ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(ctrl, Control).ID = "Searchbox"
-        Dim size As Unit = New Unit(280.0R, UnitType.Pixel)
-        CType(ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Width = size
+        ctrl.ApplyStyleSheetSkin(Me)
+        ctrl.ID = "Searchbox"
+        ctrl.Width = New Unit(280.0R, UnitType.Pixel)
         ctrl.Filter = Global.Telerik.Web.UI.SearchBoxFilter.Contains
-        CType(ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
+        ctrl.Skin = "Metro"
         CType(ctrl, IAttributeAccessor).SetAttribute("AutoPostBack", "false")
         ctrl.EnableAutoComplete = False
-        CType(ctrl, Global.Telerik.Web.UI.RadDataBoundControl).TabIndex = 0S
+        ctrl.TabIndex = 0S
         ctrl.OnClientSearch = "searchPasswordOrHost"
-        CType(ctrl, Global.Telerik.Web.UI.RadDataBoundControl).ToolTip = "Append P or H to specifically search for Passwords or Hosts"
+        ctrl.ToolTip = "Append P or H to specifically search for Passwords or Hosts"
         ctrl.EmptyMessage = "Search Passwords or Hosts ..."
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "position: relative !important;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 82462, 371, False})
@@ -169,14 +168,11 @@ Partial Public Class default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "EraseButton"
         ctrl.BorderStyle = BorderStyle.None
-        Dim size As Unit = New Unit(0.0R, UnitType.Pixel)
-        ctrl.BorderWidth = size
+        ctrl.BorderWidth = New Unit(0.0R, UnitType.Pixel)
         ctrl.ImageUrl = "~/images/black-clean-16.png"
         ctrl.OnClientClick = "EraseButtonClicked(); return false;"
-        size = New Unit(16.0R, UnitType.Pixel)
-        ctrl.Width = size
-        size = New Unit(16.0R, UnitType.Pixel)
-        ctrl.Height = size
+        ctrl.Width = New Unit(16.0R, UnitType.Pixel)
+        ctrl.Height = New Unit(16.0R, UnitType.Pixel)
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "-webkit-user-select: none; -khtml-user-select: none; -moz-user-select: none; -o-user-select: none; user-select: none; position: relative; z-index: 999999999; float: right; margin-top: -22px !important; margin-right: 30px !important; display: none;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 83443, 456, False})
         Return ctrl

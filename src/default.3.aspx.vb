@@ -21,7 +21,7 @@ Namespace ASP
             Dim link1 As System.Web.UI.HtmlControls.HtmlLink = Me.__BuildControl__control3()
             ' Sub-objects are rendered in the order they are added. Later stylesheet links
             ' therefore override earlier ones, and the code blocks come last in the head.
-            Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+            Dim parser As System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(link1)
             Dim link2 As System.Web.UI.HtmlControls.HtmlLink = Me.__BuildControl__control4()
             parser.AddParsedSubObject(link2)
@@ -394,7 +394,7 @@ Namespace ASP
             ' which float left.
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 212px; vertical-align: middle !important;")
             Dim literal1 As System.Web.UI.LiteralControl = Me.__BuildControl__control41()
-            Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+            Dim parser As System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(literal1)
             Dim logo As System.Web.UI.HtmlControls.HtmlImage = Me.__BuildControlPasswordstateLogo()
             parser.AddParsedSubObject(logo)
@@ -449,7 +449,7 @@ Namespace ASP
             ctrl.Visible = True
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "float: left; font-size: 13px; color: White;")
             Dim literal1 As System.Web.UI.LiteralControl = Me.__BuildControl__control44()
-            Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+            Dim parser As System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(literal1)
             Dim label As System.Web.UI.WebControls.Label = Me.__BuildControlBuildLabel()
             parser.AddParsedSubObject(label)
@@ -484,7 +484,7 @@ Namespace ASP
             ctrl.Visible = False
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "float: left; font-size: 13px; color: White; margin-left: 7px; margin-right: 10px;")
             Dim literal1 As System.Web.UI.LiteralControl = Me.__BuildControl__control47()
-            Dim parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+            Dim parser As System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(literal1)
             Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 80914, 294, False})
             Return ctrl

@@ -12,12 +12,12 @@ Partial Public Class default_aspx
     <DebuggerNonUserCode>
     Private Function __BuildControl__control144() As Telerik.Web.UI.RadMenuItem
         Dim item As New Telerik.Web.UI.RadMenuItem()
-        CType(item, Control).ApplyStyleSheetSkin(Me)
+        item.ApplyStyleSheetSkin(Me)
         item.Value = "Tools"
         item.GroupSettings.OffsetY = -11
         item.GroupSettings.OffsetX = 1
-        CType(item, WebControl).Width = New Unit(36, UnitType.Pixel)
-        CType(item, WebControl).Height = New Unit(42, UnitType.Pixel)
+        item.Width = New Unit(36, UnitType.Pixel)
+        item.Height = New Unit(42, UnitType.Pixel)
         item.ImageUrl = "/images/white-tools-16.png"
         CType(item, IAttributeAccessor).SetAttribute("Style", "margin-left: -3px; font-size: 15px; font-weight: 400; color: #f3f3f3 !important;")
         CType(item, IAttributeAccessor).SetAttribute("onclick", "navMenuItemClicked('Account Discovery', 'V_RadMenu');return false;")
@@ -37,10 +37,10 @@ Partial Public Class default_aspx
     Private Function __BuildControlRadMenu3() As Telerik.Web.UI.RadMenu
         Dim menu As New Telerik.Web.UI.RadMenu()
         RadMenu3 = menu
-        CType(menu, Control).ApplyStyleSheetSkin(Me)
-        CType(menu, Control).ID = "RadMenu3"
-        CType(menu, Telerik.Web.UI.RadDataBoundControl).EnableEmbeddedSkins = False
-        CType(menu, Telerik.Web.UI.RadDataBoundControl).Skin = "MetroTouch"
+        menu.ApplyStyleSheetSkin(Me)
+        menu.ID = "RadMenu3"
+        menu.EnableEmbeddedSkins = False
+        menu.Skin = "MetroTouch"
         menu.ExpandAnimation.Type = Telerik.Web.UI.AnimationType.None
         menu.ExpandDelay = 150
         menu.CollapseAnimation.Type = Telerik.Web.UI.AnimationType.None
@@ -232,9 +232,9 @@ Partial Public Class default_aspx
     <DebuggerNonUserCode>
     Private Function __BuildControl__control172() As Telerik.Web.UI.RadMenuItem
         Dim item As New Telerik.Web.UI.RadMenuItem()
-        CType(item, Control).ApplyStyleSheetSkin(Me)
+        item.ApplyStyleSheetSkin(Me)
         item.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control173))
-        CType(item, WebControl).Width = New Unit(260, UnitType.Pixel)
+        item.Width = New Unit(260, UnitType.Pixel)
         item.Value = "ReportsTemplate"
         __PageInspector_SetTraceData(New Object() {item, Nothing, 104549, 2122, False})
         Return item
@@ -249,12 +249,12 @@ Partial Public Class default_aspx
     <DebuggerNonUserCode>
     Private Function __BuildControl__control169() As Telerik.Web.UI.RadMenuItem
         Dim item As New Telerik.Web.UI.RadMenuItem()
-        CType(item, Control).ApplyStyleSheetSkin(Me)
+        item.ApplyStyleSheetSkin(Me)
         item.Value = "Reports"
         item.GroupSettings.OffsetY = -11
         item.GroupSettings.OffsetX = 1
-        CType(item, WebControl).Width = New Unit(36, UnitType.Pixel)
-        CType(item, WebControl).Height = New Unit(42, UnitType.Pixel)
+        item.Width = New Unit(36, UnitType.Pixel)
+        item.Height = New Unit(42, UnitType.Pixel)
         item.ImageUrl = "/images/white-reporting-16.png"
         CType(item, IAttributeAccessor).SetAttribute("Style", "margin-left: -3px; font-size: 15px; font-weight: 400; color: #f3f3f3 !important;")
         CType(item, IAttributeAccessor).SetAttribute("onclick", "navMenuItemClicked('Auditing', 'V_RadMenu'); return false;")
@@ -274,10 +274,10 @@ Partial Public Class default_aspx
     Private Function __BuildControlRadMenu5() As Telerik.Web.UI.RadMenu
         Dim menu As New Telerik.Web.UI.RadMenu()
         RadMenu5 = menu
-        CType(menu, Control).ApplyStyleSheetSkin(Me)
-        CType(menu, Control).ID = "RadMenu5"
-        CType(menu, Telerik.Web.UI.RadDataBoundControl).EnableEmbeddedSkins = False
-        CType(menu, Telerik.Web.UI.RadDataBoundControl).Skin = "MetroTouch"
+        menu.ApplyStyleSheetSkin(Me)
+        menu.ID = "RadMenu5"
+        menu.EnableEmbeddedSkins = False
+        menu.Skin = "MetroTouch"
         menu.ExpandAnimation.Type = Telerik.Web.UI.AnimationType.None
         menu.ExpandDelay = 150
         menu.CollapseAnimation.Type = Telerik.Web.UI.AnimationType.None

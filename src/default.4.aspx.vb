@@ -65,7 +65,7 @@ Partial Public Class default_aspx
         ' or table styles.
         ctrl.Attributes("style") = "vertical-align: middle !important;"
         ' Begin Control Tree
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         Dim __ctrl As System.Web.UI.Control
         ' Children render in the order they are added. The notice text must come before
         ' ImpersUserName so it reads "Currently Impersonating - <name>".
@@ -108,7 +108,7 @@ Partial Public Class default_aspx
         ctrl.Attributes("style") = "height: 38px !important; margin-left: 37px; border-left: 1px solid #35373d; " & _
 " border-bottom: 1px solid #7e828f !important;"
         ' Begin Control Tree
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control84()
         __parser.AddParsedSubObject(__ctrl)
@@ -148,7 +148,7 @@ Partial Public Class default_aspx
         Me.wrapper = ctrl
         ctrl.ID = "wrapper"
         ' Begin Control Tree
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control37()
         __parser.AddParsedSubObject(__ctrl)
@@ -262,7 +262,7 @@ Partial Public Class default_aspx
         ' The child is built before the parser cast. Either order works, since the child is
         ' attached only when AddParsedSubObject runs.
         __ctrl = __BuildControl__control111()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 93251, 382, False})
@@ -302,7 +302,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control114()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 93697, 372, False})
@@ -341,7 +341,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control117()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 94193, 415, False})
@@ -381,7 +381,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control120()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 94792, 406, False})
@@ -422,7 +422,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control123()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 95322, 412, False})
@@ -463,7 +463,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control126()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 95858, 413, False})
@@ -502,7 +502,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control129()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 96395, 398, False})
@@ -541,7 +541,7 @@ Partial Public Class default_aspx
         ' Begin Control Tree
         Dim __ctrl As System.Web.UI.Control
         __ctrl = __BuildControl__control132()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
         ' End Control Tree
         __PageInspector_SetTraceData(New Object() {ctrl, Nothing, 96917, 410, False})

@@ -55,7 +55,7 @@ Partial Public Class default_aspx
 
         '__control241
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control241()
-        __parser = CType(ctrl, System.Web.UI.IParserAccessor)
+        __parser = ctrl
         __parser.AddParsedSubObject(__ctrl)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 117101, 376, False})
         Return ctrl
@@ -87,7 +87,7 @@ Partial Public Class default_aspx
     Private Sub __BuildControl__control211(ByVal __ctrl As System.Web.UI.Control)
 
         Dim __parser As System.Web.UI.IParserAccessor
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         '__control212
         Dim __ctrl1 As System.Web.UI.Control = Me.__BuildControl__control212()
@@ -321,7 +321,7 @@ Partial Public Class default_aspx
 
         '__control205
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control205()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
 
         'RadMenu8
@@ -367,7 +367,7 @@ Partial Public Class default_aspx
 
         '__control101
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control101()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
 
         'PopOutMenu_Passwords
@@ -494,7 +494,7 @@ Partial Public Class default_aspx
 
         '__control246
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control246()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
 
         'shell_frame
@@ -539,7 +539,7 @@ Partial Public Class default_aspx
 
         '__control100
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control100()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
 
         'VerticalMenu
@@ -592,7 +592,7 @@ Partial Public Class default_aspx
 
         '__control36
         Dim __ctrl As System.Web.UI.Control = Me.__BuildControl__control36()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(__ctrl)
 
         'wrapper
