@@ -1,4 +1,4 @@
-' Job 6: the user's API key and the browser-extension URL built from it.
+' The user's API key and the browser-extension URL built from it.
 Imports System.Text
 Imports System.Text.RegularExpressions
 

@@ -1,4 +1,4 @@
-' Job 7: banners and the work done once a session.
+' Banners and the work done once a session.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets

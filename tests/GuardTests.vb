@@ -1,4 +1,4 @@
-' Job 5: where the page sends a request that may not see it.
+' Where the page sends a request that may not see it.
 Imports System.IO
 Imports System.Net
 

@@ -1,4 +1,4 @@
-' Job 2: the pop-out menus' items follow the user's features.
+' The pop-out menus' items follow the user's features.
 Imports System.Text.RegularExpressions
 
 Public Class MenuTests

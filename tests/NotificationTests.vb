@@ -1,4 +1,4 @@
-' Jobs 3 and 4: the user's notifications, and dismissing one or all of them.
+' The user's notifications, and dismissing one or all of them.
 Public Class NotificationTests
 
     ' Saves a user "tester" (with the settings given) holding notifications 11 and 12, and one of another user's.

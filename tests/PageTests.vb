@@ -1,4 +1,4 @@
-' Jobs 1 and 8: the signed-in page, its tabs, its logo and the session values its script reads.
+' The signed-in page, its tabs, its logo and the session values its script reads.
 Imports System.Drawing
 Imports System.Drawing.Imaging
 Imports System.IO
