@@ -114,14 +114,14 @@ Public Class _default
 
                 SetPinUnpinnedMenuState()
 
-                Dim iframe_cache As System.Web.UI.LiteralControl
+                Dim MultipleTabsScript As System.Web.UI.LiteralControl
 
                 If (Session("AllowMultipleTabs") = "False") Then
                     If ((Request.QueryString("viewpassword") = "true") Or (Request.QueryString("viewpasswordlist") = "true") Or (Request.QueryString("viewfolder") = "true") Or (Request.QueryString("viewhostfolder") = "true") Or (Request.QueryString("viewhost") = "true")) Then
                         ' Dont disable Repeat Password request
                     Else
-                        iframe_cache = New System.Web.UI.LiteralControl("<script type='text/javascript' src='/App_JScript/multipletabs_8204.min.js'></script>")
-                        Page.Header.Controls.Add(iframe_cache)
+                        MultipleTabsScript = New System.Web.UI.LiteralControl("<script type='text/javascript' src='/App_JScript/multipletabs_8204.min.js'></script>")
+                        Page.Header.Controls.Add(MultipleTabsScript)
                     End If
                 End If
 
@@ -177,9 +177,9 @@ Public Class _default
                 DisplayLogo()
 
                 NotificationsButtonDiv.Style.Add("height", Session("LogoHeight") + 16 & "px !important;")
-                Dim background_top As Integer = 0
-                background_top = CType(Session("LogoHeight") / 2, Integer) - 12
-                NotificationCount.Style.Add("top", background_top & "px !important;")
+                Dim NotificationCountTop As Integer = 0
+                NotificationCountTop = CType(Session("LogoHeight") / 2, Integer) - 12
+                NotificationCount.Style.Add("top", NotificationCountTop & "px !important;")
 
                 If (Session("PassiveNode") = True) Then
                     PassiveNodeMessage.Visible = True
